@@ -64,6 +64,16 @@ Public Class NhaMayThu
         Return bang
     End Function
 
+    ''' <summary>Lets the program's timers and windows run until dieuKien holds.</summary>
+    Public Shared Sub ChoDen(ByVal dieuKien As Func(Of Boolean))
+        Dim han As Date = Now.AddSeconds(15)
+        While Not dieuKien()
+            Assert.True(Now < han, "timed out")
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
     ''' <summary>Ends the link: the PLC stops answering.</summary>
     Public Sub NgatPLC()
         If Not _plc.HasExited Then _plc.Kill()
