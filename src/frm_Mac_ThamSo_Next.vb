@@ -347,6 +347,7 @@ Public Class frm_Mac_ThamSo_Next
         If CB_khachhang.Text = "" Then
             MsgBox("Chưa chọn tên khách hàng", MsgBoxStyle.Information, "Thông báo")
             CB_khachhang.Select()
+            Exit Sub
         End If
         If txt_tgtron.Text = "" Or Val(txt_tgtron.Text) < 15 Or Val(txt_tgtron.Text) > 120 Then
             MsgBox("Nhập sai thời gian trộn (15-120s)", MsgBoxStyle.Information, "Thông báo")

@@ -1,0 +1,51 @@
+''' <summary>frm_Mac_ThamSo_Next: the next truck, saved and sent to the PLC.</summary>
+Public Class NextTruckTests
+    Private Shared Sub DanhMuc()
+        NhaMayThu.Sql("insert into KhachHang values (1, 'Công ty A', '01/12/2026')")
+        NhaMayThu.Sql("insert into CongTrinh values (1, 'Quốc lộ 1', '01/12/2026')")
+        NhaMayThu.Sql("insert into BienSoXe values (1, '29C12345', '01/12/2026')")
+    End Sub
+
+    <Fact>
+    Public Sub NextTruckIsSavedAndSentToThePlc()
+        Using New NhaMayThu()
+            DanhMuc()
+            Assert.True(ConectPLC())
+            Dim f As New frm_Mac_ThamSo_Next()
+            f.Show()
+            f.CB_khachhang.Text = "Công ty A" : f.CB_congtrinh.Text = "Quốc lộ 1" : f.CB_soxe.Text = "29C12345"
+            f.TB_some.Text = "5"
+            f.BT_chon.PerformClick()
+            Assert.True(XeNext)
+            Dim ts As DataRow = NhaMayThu.Sql("select * from ThamSo").Rows(0)
+            Assert.Equal(5L, ts("SoMeDinhMuc"))
+            Assert.Equal(1L, ts("Ma_CT_KH"))
+            Assert.Equal("Công ty A", NhaMayThu.Sql("select TenKhachHang from CongTrinh_KhachHang").Rows(0)(0))
+            Assert.Equal("2345" & "0005" & "1000" & "0250" & "0200" & "0200" & "0150" & "0150" & "0050" & "0100" &
+                         "0005" & "0180" & "0140" & "0170" & "0140" & "0030" & "0050", Mid(ReadPLC("RD", "1820", "0020"), 13))
+            Assert.Equal("0020", ReadPLC("RH", "0040", "0001"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NextTruckWithNoCustomerChangesNothing()
+        Using New NhaMayThu()
+            NhaMayThu.Sql("insert into CongTrinh values (1, 'Quốc lộ 1', '01/12/2026')")
+            Assert.True(ConectPLC())
+            Dim f As New frm_Mac_ThamSo_Next()
+            f.Show()
+            f.CB_khachhang.Text = "" : f.CB_congtrinh.Text = "Quốc lộ 1"
+            f.TB_sokhoi.Text = "1200" : f.TB_some.Text = "5"
+            Dim thongBao As List(Of String) = HopThoai.TraLoi(DialogResult.OK, Sub() f.BT_chon.PerformClick())
+            Assert.Equal({"Chưa chọn tên khách hàng"}, thongBao)
+            Assert.False(XeNext)
+            Dim ts As DataRow = NhaMayThu.Sql("select * from ThamSo").Rows(0)
+            Assert.Equal(1000.0, ts("KhoiLuongMe"))
+            Assert.Equal(10L, ts("SoMeDinhMuc"))
+            Assert.Equal(0, NhaMayThu.Sql("select * from CongTrinh_KhachHang").Rows.Count)
+            Assert.Equal("00000000", ReadPLC("RD", "1832", "0002"))
+            Assert.Equal("0000", ReadPLC("RH", "0040", "0001"))
+            f.Close()
+        End Using
+    End Sub
+End Class
