@@ -13,7 +13,7 @@ socat pty,raw,echo=0,link=COM1 pty,raw,echo=0,link=PLC1 &
 for i in $(seq 50); do [ -e COM1 ] && [ -e PLC1 ] && break; sleep 0.1; done
 exec 3<&0
 mono "$top/stubs/PlcStandIn/bin/Debug/net48/PlcStandIn.exe" PLC1 <&3 &
-export MONO_IOMAP=all LANG=en_US.UTF-8
+export MONO_IOMAP=all LANG=C.UTF-8
 if [ -n "${DISPLAY:-}" ]; then
   mono AsphaltPlant.exe
 else

@@ -87,9 +87,9 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Shadows ReadOnly Property Parameters() As SqliteParameterCollection
+        Public Shadows ReadOnly Property Parameters() As OleDbParameterCollection
             Get
-                Return _lenh.Parameters
+                Return New OleDbParameterCollection(_lenh.Parameters)
             End Get
         End Property
 
@@ -180,6 +180,27 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
             Return _lenh.ExecuteReader(behavior)
         End Function
+    End Class
+
+    ''' <summary>
+    ''' As in OleDb, parameters bind by position and a name may repeat: each one is added unnamed.
+    ''' </summary>
+    Public Class OleDbParameterCollection
+        Private ReadOnly _danhSach As SqliteParameterCollection
+
+        Friend Sub New(ByVal danhSach As SqliteParameterCollection)
+            _danhSach = danhSach
+        End Sub
+
+        Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As SqliteParameter
+            Dim thamSo As New SqliteParameter() With {.Value = value}
+            _danhSach.Add(thamSo)
+            Return thamSo
+        End Function
+
+        Public Sub Clear()
+            _danhSach.Clear()
+        End Sub
     End Class
 
     Public Class OleDbDataReader

@@ -74,6 +74,30 @@ Public Class NhaMayThu
         End While
     End Sub
 
+    ''' <summary>Runs a print job and gives the text of the PDF pages it printed.</summary>
+    Public Shared Function TrangIn(ByVal viec As Action) As String
+        Dim thuMucIn As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        IO.Directory.CreateDirectory(thuMucIn)
+        Dim truoc As New HashSet(Of String)(IO.Directory.GetFiles(thuMucIn))
+        viec()
+        Dim han As Date = Now.AddSeconds(60)
+        Dim moi As String()
+        Do
+            Assert.True(Now < han, "nothing was printed")
+            Threading.Thread.Sleep(200)
+            moi = IO.Directory.GetFiles(thuMucIn).Where(Function(t) Not truoc.Contains(t)).OrderBy(Function(t) t).ToArray()
+        Loop Until moi.Length > 0 AndAlso ChayLenh("lpstat", "-o").Trim() = ""
+        Return String.Concat(moi.Select(Function(t) ChayLenh("pdftotext", "-layout """ & t & """ -")))
+    End Function
+
+    Private Shared Function ChayLenh(ByVal lenh As String, ByVal thamSo As String) As String
+        Using p As Process = Process.Start(New ProcessStartInfo(lenh, thamSo) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
+            Dim ra As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return ra
+        End Using
+    End Function
+
     ''' <summary>Ends the link: the PLC stops answering.</summary>
     Public Sub NgatPLC()
         If Not _plc.HasExited Then _plc.Kill()
