@@ -68,10 +68,6 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly _lenh As SqliteCommand
         Private _cauLenh As String = ""
 
-        Public Sub New()
-            _lenh = New SqliteCommand()
-        End Sub
-
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             _lenh = New SqliteCommand(connection.Sqlite)
             CommandText = cmdText
