@@ -125,6 +125,7 @@ Public Class frm_Mac_ThamSo_Next
     Private Sub KhoitaoDanhsach1(ByVal xoa As Boolean)
         Dim so As Integer
         Dim tonn As Boolean
+        DG_mac.SetDataBinding(Nothing, "")
         SQLStr = "Select TenMac,Nhua,PhuGia,SBS,CotLieu1,CotLieu2,CotLieu3,CotLieu4,CotLieu5 from Mac"
         dbAdaptr.TableMappings.Add("Table", "Mac")
         cmd.CommandText = SQLStr

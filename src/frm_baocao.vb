@@ -130,6 +130,8 @@ Public Class frm_baocao
             SQLStr = "Select Gio,TenKhachHang,TenCongTrinh,SoXe,NhietDoXuat,CotLieu1,CotLieu2,CotLieu3,CotLieu4,CotLieu5,Nhua,PhuGia,SBS,KhoiLuongXe,MaLamViec From LuuXe Where VAL(Mid(Trim(Ngay),7,4) & Mid(Trim(Ngay),4,2) & Mid(Trim(Ngay),1,2))='" & Val(Ngay) & "' AND TenCongTrinh=? Order By Gio"
             StrTong = "Select sum(CotLieu1) as cl1,sum(CotLieu2) as cl2,sum(CotLieu3) as cl3,sum(CotLieu4) as cl4,sum(CotLieu5) as cl5,sum(Nhua) as nh,sum(PhuGia) as fg,sum(SBS) as sb,sum(KhoiLuongXe) as sk From LuuXe Where VAL(Mid(Trim(Ngay),7,4) & Mid(Trim(Ngay),4,2) & Mid(Trim(Ngay),1,2))='" & Val(Ngay) & "' AND TenCongTrinh=?"
         End If
+        DataGrid1.SetDataBinding(Nothing, "")
+        DataGrid2.SetDataBinding(Nothing, "")
         ' The grids bind to this DataSet, so it is emptied first to keep rows from the previous
         ' view from piling up.
         dslx.Clear()

@@ -30,6 +30,7 @@ Public Class frm_chonmac
         TB_tenmac.Enabled = False
     End Sub
     Private Sub KhoitaoDanhsach(ByVal xoa As Boolean)
+        DG_mac.SetDataBinding(Nothing, "")
         ' Grid column indexes 0 to 8 used in this form follow the column order of this Select.
         SQLStr = "Select TenMac,Nhua,PhuGia,SBS,CotLieu1,CotLieu2,CotLieu3,CotLieu4,CotLieu5 from Mac"
         dbAdaptr.TableMappings.Add("Table", "Mac")

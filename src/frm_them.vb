@@ -31,6 +31,9 @@ Public Class frm_them
     End Sub
 
     Private Sub KhoitaoDS()
+        DG_khachhang.SetDataBinding(Nothing, "")
+        DG_congtrinh.SetDataBinding(Nothing, "")
+        DG_soxe.SetDataBinding(Nothing, "")
         SQLStr = "Select MaSoXe,SoXe,NgayNhap from BienSoXe Order By MaSoXe"
         dbAdaptr.TableMappings.Add("Table", "BienSoXe")
         cmd = New OleDb.OleDbCommand(SQLStr, Cn)

@@ -5,21 +5,26 @@ Public Class DatabaseTests
         Using New NhaMayThu()
             Dim f As New frm_chonmac()
             f.Show()
-            ' The shipped recipe goes first, so that the new one is the grid's only row.
+            ' The shipped recipe goes first, so that the new ones are the grid's only rows.
             f.BT_xoa.PerformClick()
             f.RB_taomoi.Checked = True
             f.TB_tenmac.Text = "BTN12"
             f.TB_nhua.Text = "55" : f.TB_phugia.Text = "15" : f.TB_SBS.Text = "4.56"
             f.TB_cl1.Text = "300" : f.TB_cl2.Text = "250" : f.TB_cl3.Text = "200" : f.TB_cl4.Text = "130" : f.TB_cl5.Text = "50"
             f.BT_them.PerformClick()
+            ' A second recipe saved in the same open form is the one that a click then chooses.
+            f.RB_taomoi.Checked = True
+            f.TB_tenmac.Text = "BTN15" : f.TB_cl1.Text = "250" : f.TB_cl2.Text = "300"
+            f.BT_them.PerformClick()
+            f.DG_mac.CurrentRowIndex = 1
             f.BT_chon.PerformClick()
 
             KhoiTaoHeThong()
-            Assert.Equal("BTN12", TS.TenMac)
-            Assert.Equal("BTN12", MC.TenMac)
+            Assert.Equal("BTN15", TS.TenMac)
+            Assert.Equal("BTN15", MC.TenMac)
             Assert.Equal(55.0, MC.Nhua)
             Assert.Equal(4.6, MC.SBS)
-            Assert.Equal(300.0, MC.CotLieu1)
+            Assert.Equal(250.0, MC.CotLieu1)
             Assert.Equal(50.0, MC.CotLieu5)
         End Using
     End Sub
@@ -72,9 +77,11 @@ Public Class DatabaseTests
             f.BT_SX_xoa.PerformClick()
             f.TabControl1.SelectedTab = f.TP_congtrinh
             f.BT_CT_xoa.PerformClick()
+            ' After the reloads in the same open form, the clicked row is the one deleted.
             f.TabControl1.SelectedTab = f.TP_khachhang
+            f.DG_khachhang.CurrentRowIndex = 1
             f.BT_KH_xoa.PerformClick()
-            Assert.Equal({"Công ty B"}, NhaMayThu.Sql("select TenKhachHang from KhachHang").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            Assert.Equal({"Công ty A"}, NhaMayThu.Sql("select TenKhachHang from KhachHang").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             Assert.Equal(0, NhaMayThu.Sql("select * from CongTrinh").Rows.Count)
             Assert.Equal(0, NhaMayThu.Sql("select * from BienSoXe").Rows.Count)
             f.Close()

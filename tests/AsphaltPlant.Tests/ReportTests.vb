@@ -31,6 +31,11 @@ Public Class ReportTests
             Assert.Equal(3000.5, ketQua.Tables("Tong").Rows(0)("sk"))
             Assert.Equal(2800.5, ketQua.Tables("Tong").Rows(0)("cl1"))
             Assert.True(f.BT_in.Enabled)
+            ' A second Xem in the same window shows the rows again, and a click on one takes.
+            f.BT_xem.PerformClick()
+            Assert.Equal(2, f.DataGrid1.VisibleRowCount)
+            f.DataGrid1.CurrentRowIndex = 1
+            Assert.Equal(1, f.DataGrid1.CurrentRowIndex)
         End Using
     End Sub
 
