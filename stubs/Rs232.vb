@@ -10,7 +10,7 @@ Public Class Rs232
         Parity_None = 0
     End Enum
 
-    Private _luong As IO.FileStream
+    Private _luong, _ghi As IO.FileStream
 
     Public Property Port As Integer
     Public Property BaudRate As Integer = 9600
@@ -28,7 +28,10 @@ Public Class Rs232
             "-F " & thietBi & " " & BaudRate & " cs" & DataBit & " -parenb -cstopb raw -echo min 0 time " & Math.Max(1, (Timeout + 99) \ 100)) With {.UseShellExecute = False})
         stty.WaitForExit()
         If stty.ExitCode <> 0 Then Throw New IO.IOException("Cannot set up " & thietBi)
-        _luong = New IO.FileStream(thietBi, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
+        ' Reading and writing go through a stream each, so that, as on a serial port, a write never
+        ' drops what came in and was not read yet.
+        _luong = New IO.FileStream(thietBi, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, 1)
+        _ghi = New IO.FileStream(thietBi, IO.FileMode.Open, IO.FileAccess.Write, IO.FileShare.ReadWrite, 1)
     End Sub
 
     ''' <summary>
@@ -47,7 +50,7 @@ Public Class Rs232
 
     Public Sub Write(ByVal data As String)
         Dim gui As Byte() = Text.Encoding.ASCII.GetBytes(data)
-        _luong.Write(gui, 0, gui.Length)
-        _luong.Flush()
+        _ghi.Write(gui, 0, gui.Length)
+        _ghi.Flush()
     End Sub
 End Class
