@@ -380,7 +380,9 @@ Module Md_chinh
         End If
 
         'doc byte thu hai thanh cong neu bang 0 O
-        dodai = 10
+        ' The reply is "@", two unit digits, two command letters, a two-digit end code, two
+        ' checksum digits, "*" and CR: 11 characters, of which 10 follow the "@".
+        dodai = 11
         socount = 1
         While socount <= dodai - 1
             StrGui = DocCom()
@@ -398,8 +400,8 @@ Module Md_chinh
         End While
 
         'kiem tra check sum
-        StrCheck1 = tinhchecksum(Left(StrNhan, Len(StrNhan) - 3))
-        StrCheck2 = Mid(StrNhan, Len(StrNhan) - 2, 2)
+        StrCheck1 = tinhchecksum(Left(StrNhan, Len(StrNhan) - 4))
+        StrCheck2 = Mid(StrNhan, Len(StrNhan) - 3, 2)
         If StrCheck1 <> StrCheck2 Then
             Return False
         End If
@@ -436,7 +438,9 @@ Module Md_chinh
         End If
 
         'doc byte thu hai thanh cong neu bang 0 O
-        dodai = 10
+        ' The reply is "@", two unit digits, two command letters, a two-digit end code, two
+        ' checksum digits, "*" and CR: 11 characters, of which 10 follow the "@".
+        dodai = 11
         socount = 1
         While socount <= dodai - 1
             StrGui = DocCom()
@@ -454,8 +458,8 @@ Module Md_chinh
         End While
 
         'kiem tra check sum
-        StrCheck1 = tinhchecksum(Left(StrNhan, Len(StrNhan) - 3))
-        StrCheck2 = Mid(StrNhan, Len(StrNhan) - 2, 2)
+        StrCheck1 = tinhchecksum(Left(StrNhan, Len(StrNhan) - 4))
+        StrCheck2 = Mid(StrNhan, Len(StrNhan) - 3, 2)
         If StrCheck1 <> StrCheck2 Then
             Return False
         End If

@@ -105,6 +105,11 @@ Public Class frm_ChuanCan
         Dim ketqua As Boolean
         Dim t As String
 
+        ' The reading divides below: an empty or zero reading would send no number to the PLC.
+        If Val(TB_SoBaoCL.Text) = 0 Then
+            MsgBox("Nhập sai số báo", MsgBoxStyle.Information, "Thông báo")
+            Exit Sub
+        End If
         ' Lay gia tri ha so Co
         nhan = ReadPLC("RD", "0131", "0001")
         Fc_CL = Val(Mid(nhan, 1, 4))

@@ -62,16 +62,16 @@ Public Class frm_DMData
 
     End Sub
     ''' <summary>
-    ''' Left-pads Xau with "0" up to dai characters, e.g. "12" with dai 4 becomes "0012". Text
-    ''' already dai characters or longer is returned unchanged and never cut, so "12345" stays
-    ''' "12345" and the default box text "0.000" stays "0.000".
+    ''' Left-pads Xau with "0" up to dai characters, e.g. "12" with dai 4 becomes "0012". Longer
+    ''' text keeps its last dai characters, so "12345" becomes "2345" and the default box text
+    ''' "0.000" becomes ".000", and every field stays dai characters wide.
     ''' </summary>
     Private Function ThemKyTu(ByVal Xau As String, ByVal dai As Integer) As String
 
         Do While Len(Xau) < dai
             Xau = "0" + Xau
         Loop
-        Return Xau
+        Return Mid(Xau, Len(Xau) - dai + 1)
     End Function
     ''' <summary>
     ''' BT_chon and Button2 both run this write. Load only disables BT_chon, so Button2 can send the
@@ -83,6 +83,11 @@ Public Class frm_DMData
         Dim Diachi_Dau As String
         Dim itmp As Integer
         'Ghi
+        ' Without a start address the block would land at 0000.
+        If Not IsNumeric(txt_DiachiDau.Text) Then
+            MsgBox("Nhập sai địa chỉ đầu", MsgBoxStyle.Information, "Thông báo")
+            Exit Sub
+        End If
 
         Str_Data = ""
         Nhan1 = Trim(D2150.Text)

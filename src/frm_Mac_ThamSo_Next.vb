@@ -244,7 +244,7 @@ Public Class frm_Mac_ThamSo_Next
             cmd.Parameters.Clear()
         End If
         ' In edit mode the name box is disabled, so the row is matched by the name of the selected
-        ' grid row.
+        ' grid row, trimmed on both sides.
         If RB_suamac.Checked Then
             SQLStr = "Update Mac Set " & _
                 "Nhua='" & Mac_new.Nhua & _
@@ -254,7 +254,7 @@ Public Class frm_Mac_ThamSo_Next
                 "',CotLieu2='" & Mac_new.CotLieu2 & _
                 "',CotLieu3='" & Mac_new.CotLieu3 & _
                 "',CotLieu4='" & Mac_new.CotLieu4 & _
-                "',CotLieu5='" & Mac_new.CotLieu5 & "' Where TenMac=?"
+                "',CotLieu5='" & Mac_new.CotLieu5 & "' Where trim(TenMac)=?"
             cmd.CommandText = SQLStr
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@TenMac", Mac_new.TenMac)
@@ -286,6 +286,8 @@ Public Class frm_Mac_ThamSo_Next
 
     Private Sub RB_suamac_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_suamac.CheckedChanged
         If RB_suamac.Checked Then
+            ' With no stored recipes the grid has no row to show.
+            If tab_mac.Rows.Count = 0 Then Exit Sub
             Dim dong As Integer = DG_mac.CurrentRowIndex
             TB_tenmac.Text = DG_mac(dong, 0)
             TB_nhua.Text = DG_mac(dong, 1)
@@ -311,6 +313,7 @@ Public Class frm_Mac_ThamSo_Next
     End Sub
 
     Private Sub BT_chon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_chon.Click
+        If tab_mac.Rows.Count = 0 Then Exit Sub
         Dim dong As Integer = DG_mac.CurrentRowIndex
         TS_Next.TenMac = DG_mac(dong, 0)
         MC_Next.TenMac = DG_mac(dong, 0)
@@ -397,7 +400,8 @@ Public Class frm_Mac_ThamSo_Next
         Next
         ' The list was ordered by Ma_CT_KH, so the last row holds the highest code. A new code is
         ' that code + 1, for example 17 gives 18, or 1 when the table is empty. tab_CTKH is read
-        ' only when the lists load, so rows inserted here are not in it until the next load.
+        ' when the lists load, and a row inserted here is added to it as well, so that a second
+        ' Chọn in this form finds the pair and a further new pair gets the next code.
         If datontai = False Then
             If tab_CTKH.Rows.Count = 0 Then
                 so = 1
@@ -414,6 +418,7 @@ Public Class frm_Mac_ThamSo_Next
             cmd.Parameters.AddWithValue("@TenCongTrinh", Trim(TS_Next.CongTrinh))
             cmd.Parameters.AddWithValue("@TenKhachHang", Trim(TS_Next.KhachHang))
             cmd.ExecuteNonQuery()
+            tab_CTKH.Rows.Add(MaCTKH, TS_Next.MaCongTrinh, Trim(TS_Next.CongTrinh), TS_Next.MaKhachHang, Trim(TS_Next.KhachHang), TS_Next.KhoiLuongDaXuat, TS_Next.KhoiLuongDat, TS_Next.SoPhieu)
         End If
         SQLStr = "Update ThamSo Set " & _
                "KhoiLuongMe='" & TS_Next.KhoiLuongMe & _

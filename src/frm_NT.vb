@@ -80,11 +80,12 @@ Public Class frm_NT
         ChuoiCon = Trim(Str(10 * Val(TB_BuNhua.Text))) : ChuoiCon = ThemKyTu(ChuoiCon, 4) : Chuoi = Chuoi & ChuoiCon
         ' SBS is in 0.01 kg units, so 0.35 becomes 35 and is sent as "0035".
         ChuoiCon = Trim(Str(100 * Val(TB_BuSBS.Text))) : ChuoiCon = ThemKyTu(ChuoiCon, 4) : Chuoi = Chuoi & ChuoiCon
-        ' Each write is bracketed by mode "02" before and "03" after. A new block should follow
-        ' the same pattern.
+        ' Each write is bracketed by mode "02" before and "03" after, and a failed write stops the
+        ' send with a message. A new block should follow the same pattern.
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0080", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         'luong 0120-0122 bu bi
         'cong theo thu tu : Cot lieu, Nhua, Phu gia
@@ -98,6 +99,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0120", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         'luong 0126 bu bi SBS
         Chuoi = ""
@@ -108,6 +110,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0126", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         'Cân SBS 0182 - 0184
         Chuoi = ""
@@ -122,6 +125,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0182", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         'Cac luong tu 0150-0169
         Chuoi = ""
@@ -156,6 +160,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0150", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         'luong 0172-0178
         Chuoi = ""
@@ -172,6 +177,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "0172", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
 
         ' The empty resin level is a single word at 2153, apart from the other ranges, in 0.1 kg
         ' units. So 12.5 becomes "0125".
@@ -179,6 +185,7 @@ Public Class frm_NT
         SetPLCMode("02")
         ketqua = WritePLC("WD", "2153", Chuoi)
         SetPLCMode("03")
+        If Not ketqua Then MsgBox("Không gửi được dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo") : Exit Sub
         ' Ket luan:
         MsgBox("Đã gửi thành công dữ liệu xuống PLC !", MsgBoxStyle.Information, "Thông báo")
     End Sub
@@ -248,54 +255,54 @@ Public Class frm_NT
 
 
     ''' <summary>
-    ''' Reloads the saved values and copies them into the text boxes. On the next timer tick every
-    ''' field turns white.
+    ''' Reloads the saved values and copies them into the text boxes, fractions with a period as in
+    ''' BT_DocTuPLC_Click. On the next timer tick every field turns white.
     ''' </summary>
     Private Sub BT_DocCSDL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_DocCSDL.Click
         DocTSHTfromCSDL()
         TB_C1.Text = C1
-        TB_F1.Text = F1
-        TB_U1.Text = U1
+        TB_F1.Text = F1.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U1.Text = U1.ToString(Globalization.CultureInfo.InvariantCulture)
         TB_C2.Text = C2
-        TB_F2.Text = F2
-        TB_U2.Text = U2
+        TB_F2.Text = F2.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U2.Text = U2.ToString(Globalization.CultureInfo.InvariantCulture)
         TB_C3.Text = C3
-        TB_F3.Text = F3
-        TB_U3.Text = U3
-        TB_C4.Text = C4
-        TB_F4.Text = F4
-        TB_U4.Text = U4
+        TB_F3.Text = F3.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U3.Text = U3.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_C4.Text = C4.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_F4.Text = F4.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U4.Text = U4.ToString(Globalization.CultureInfo.InvariantCulture)
         TB_BiCL.Text = KLB1
-        TB_BiNhua.Text = KLB2
-        TB_BiPG.Text = KLB3
-        TB_BiSBS.Text = KLB4
+        TB_BiNhua.Text = KLB2.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BiPG.Text = KLB3.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BiSBS.Text = KLB4.ToString(Globalization.CultureInfo.InvariantCulture)
         TB_T_Tang.Text = T1
         TB_H_Tang.Text = H1
         TB_T_Nhua.Text = T2
         TB_H_Nhua.Text = H2
         TB_T_TCNong.Text = T3
         TB_H_TCNong.Text = H3
-        TB_TGPhunNhua.Text = TGTrePhunNhua
-        TB_TrXaPGia.Text = TGTreXaFG
-        TB_TrXaNhua.Text = TGTreXaNhua
-        TB_TrXaSBS.Text = TGTreXaSBS
-        TB_TreChotNhua.Text = TGTreChotNhua
-        TB_TreChotFG.Text = TGTreChotFG
-        TB_TreChotSBS.Text = TGTreChotSBS
-        TB_TreKTXaDong.Text = TGTreKTXaDong
-        TB_TGKTDongMo.Text = TGKTDongMo
-        TB_TreDongXaFG.Text = TGTreDongXaFG
-        TB_TreDongXaNhua.Text = TGTreDongXaNhua
-        TB_TreDongXaSBS.Text = TGTreDongXaSBS
+        TB_TGPhunNhua.Text = TGTrePhunNhua.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaPGia.Text = TGTreXaFG.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaNhua.Text = TGTreXaNhua.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaSBS.Text = TGTreXaSBS.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreChotNhua.Text = TGTreChotNhua.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreChotFG.Text = TGTreChotFG.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreChotSBS.Text = TGTreChotSBS.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreKTXaDong.Text = TGTreKTXaDong.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TGKTDongMo.Text = TGKTDongMo.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaFG.Text = TGTreDongXaFG.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaNhua.Text = TGTreDongXaNhua.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaSBS.Text = TGTreDongXaSBS.ToString(Globalization.CultureInfo.InvariantCulture)
         TB_BuCL1.Text = BuThoCL1
         TB_BuCL2.Text = BuThoCL2
         TB_BuCL3.Text = BuThoCL3
         TB_BuCL4.Text = BuThoCL4
         TB_BuCL5.Text = BuThoCL5
-        TB_BuPG.Text = BuThoFG
-        TB_BuNhua.Text = BuThoNhua
-        TB_BuSBS.Text = BuThoSBS
-        TB_CatNhua.Text = MucCatNhua
+        TB_BuPG.Text = BuThoFG.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BuNhua.Text = BuThoNhua.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BuSBS.Text = BuThoSBS.ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_CatNhua.Text = MucCatNhua.ToString(Globalization.CultureInfo.InvariantCulture)
 
     End Sub
 
@@ -303,7 +310,8 @@ Public Class frm_NT
     ''' Each reply is a run of four-character words. Word k of a block starts at character 4k+1,
     ''' e.g. word 0172 of the block at 0150 starts at 4*22+1 = 89. Val of a missing or short
     ''' substring gives 0, so a short reply shows zeros rather than raising an error. The divisors
-    ''' undo the factors used in BT_chon_Click.
+    ''' undo the factors used in BT_chon_Click. A fraction is written with the period that Val
+    ''' reads back, whatever the regional settings.
     ''' </summary>
     Private Sub BT_DocTuPLC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DocTuPLC.Click
 
@@ -312,49 +320,49 @@ Public Class frm_NT
         ' Seven words cover 0120 to 0126. Characters 13 to 24, words 0123 to 0125, are read but
         ' not shown.
         TB_BiCL.Text = Val(Mid(Nhan, 1, 4))
-        TB_BiNhua.Text = Val(Mid(Nhan, 5, 4)) / 10
-        TB_BiPG.Text = Val(Mid(Nhan, 9, 4)) / 10
+        TB_BiNhua.Text = (Val(Mid(Nhan, 5, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BiPG.Text = (Val(Mid(Nhan, 9, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
         ' Characters 25 to 28 are word 0126, written on its own in BT_chon_Click.
-        TB_BiSBS.Text = Val(Mid(Nhan, 25, 4)) / 100
+        TB_BiSBS.Text = (Val(Mid(Nhan, 25, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
 
         'Doc cac thong so tu 0182-0184
         Nhan = ReadPLC("RD", "0182", "0003")
         ' Three words, 0182 to 0184, for the SBS scale. C is in tenths here.
-        TB_C4.Text = Val(Mid(Nhan, 1, 4)) / 10
-        TB_F4.Text = Val(Mid(Nhan, 5, 4)) / 1000
-        TB_U4.Text = Val(Mid(Nhan, 9, 4)) / 100
+        TB_C4.Text = (Val(Mid(Nhan, 1, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_F4.Text = (Val(Mid(Nhan, 5, 4)) / 1000).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U4.Text = (Val(Mid(Nhan, 9, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
 
         'Doc cac thong so tu 0150-0178
         Nhan = ReadPLC("RD", "0150", "0029")
         ' 29 words cover 0150 to 0178 in one request.
         TB_C1.Text = Val(Mid(Nhan, 1, 4))
-        TB_F1.Text = Val(Mid(Nhan, 5, 4)) / 1000
-        TB_U1.Text = Val(Mid(Nhan, 9, 4)) / 100
+        TB_F1.Text = (Val(Mid(Nhan, 5, 4)) / 1000).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U1.Text = (Val(Mid(Nhan, 9, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
         TB_C2.Text = Val(Mid(Nhan, 13, 4))
-        TB_F2.Text = Val(Mid(Nhan, 17, 4)) / 1000
-        TB_U2.Text = Val(Mid(Nhan, 21, 4)) / 100
+        TB_F2.Text = (Val(Mid(Nhan, 17, 4)) / 1000).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U2.Text = (Val(Mid(Nhan, 21, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
         TB_C3.Text = Val(Mid(Nhan, 25, 4))
-        TB_F3.Text = Val(Mid(Nhan, 29, 4)) / 1000
-        TB_U3.Text = Val(Mid(Nhan, 33, 4)) / 100
+        TB_F3.Text = (Val(Mid(Nhan, 29, 4)) / 1000).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_U3.Text = (Val(Mid(Nhan, 33, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
         TB_T_Tang.Text = Val(Mid(Nhan, 37, 4))
         TB_H_Tang.Text = Val(Mid(Nhan, 41, 4))
         TB_T_Nhua.Text = Val(Mid(Nhan, 45, 4))
         TB_H_Nhua.Text = Val(Mid(Nhan, 49, 4))
         TB_T_TCNong.Text = Val(Mid(Nhan, 53, 4))
         TB_H_TCNong.Text = Val(Mid(Nhan, 57, 4))
-        TB_TGPhunNhua.Text = Val(Mid(Nhan, 61, 4)) / 10
-        TB_TrXaPGia.Text = Val(Mid(Nhan, 65, 4)) / 10
-        TB_TrXaNhua.Text = Val(Mid(Nhan, 69, 4)) / 10
-        TB_TrXaSBS.Text = Val(Mid(Nhan, 73, 4)) / 10
-        TB_TreChotSBS.Text = Val(Mid(Nhan, 77, 4)) / 10
+        TB_TGPhunNhua.Text = (Val(Mid(Nhan, 61, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaPGia.Text = (Val(Mid(Nhan, 65, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaNhua.Text = (Val(Mid(Nhan, 69, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TrXaSBS.Text = (Val(Mid(Nhan, 73, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreChotSBS.Text = (Val(Mid(Nhan, 77, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
         ' Characters 81 to 88, words 0170 and 0171, are skipped. Character 89 is word 0172.
-        TB_TreChotNhua.Text = Val(Mid(Nhan, 89, 4)) / 10
-        TB_TreChotFG.Text = Val(Mid(Nhan, 93, 4)) / 10
-        TB_TreKTXaDong.Text = Val(Mid(Nhan, 97, 4)) / 10
-        TB_TGKTDongMo.Text = Val(Mid(Nhan, 101, 4)) / 10
-        TB_TreDongXaFG.Text = Val(Mid(Nhan, 105, 4)) / 10
-        TB_TreDongXaNhua.Text = Val(Mid(Nhan, 109, 4)) / 10
-        TB_TreDongXaSBS.Text = Val(Mid(Nhan, 113, 4)) / 10
+        TB_TreChotNhua.Text = (Val(Mid(Nhan, 89, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreChotFG.Text = (Val(Mid(Nhan, 93, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreKTXaDong.Text = (Val(Mid(Nhan, 97, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TGKTDongMo.Text = (Val(Mid(Nhan, 101, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaFG.Text = (Val(Mid(Nhan, 105, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaNhua.Text = (Val(Mid(Nhan, 109, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_TreDongXaSBS.Text = (Val(Mid(Nhan, 113, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
 
 
         'doc cac thong so tu 0080 - 0087
@@ -365,15 +373,15 @@ Public Class frm_NT
         TB_BuCL3.Text = Val(Mid(Nhan, 9, 4))
         TB_BuCL4.Text = Val(Mid(Nhan, 13, 4))
         TB_BuCL5.Text = Val(Mid(Nhan, 17, 4))
-        TB_BuPG.Text = Val(Mid(Nhan, 21, 4)) / 10
-        TB_BuNhua.Text = Val(Mid(Nhan, 25, 4)) / 10
-        TB_BuSBS.Text = Val(Mid(Nhan, 29, 4)) / 100
+        TB_BuPG.Text = (Val(Mid(Nhan, 21, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BuNhua.Text = (Val(Mid(Nhan, 25, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        TB_BuSBS.Text = (Val(Mid(Nhan, 29, 4)) / 100).ToString(Globalization.CultureInfo.InvariantCulture)
 
 
         ' doc tu 2153
         Nhan = ReadPLC("RD", "2153", "0001")
         ' One word at 2153, in 0.1 kg units.
-        TB_CatNhua.Text = Val(Mid(Nhan, 1, 4)) / 10
+        TB_CatNhua.Text = (Val(Mid(Nhan, 1, 4)) / 10).ToString(Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     ''' <summary>

@@ -157,8 +157,10 @@ Public Class frm_baocao
         cmd.Cancel()
         tab_luuxe = dslx.Tables("LuuXe")
         tab_tong = dslx.Tables("Tong")
-        ' With no rows, the controls keep whatever state they had before the click.
+        ' With no rows, the grids stay empty, printing is disabled and the ticket buttons are hidden,
+        ' so nothing of an earlier view can be printed.
         If tab_luuxe.Rows.Count = 0 Then
+            BT_in.Enabled = False : BT_xe.Visible = False : BT_me.Visible = False
             MsgBox("Không có số liệu lưu trữ !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo")
             Exit Sub
         End If
@@ -336,10 +338,12 @@ Public Class frm_baocao
 
     ''' <summary>
     ''' A new date means new customer and project lists. ds is cleared first so the names from the
-    ''' old day are not kept alongside the new ones.
+    ''' old day are not kept alongside the new ones. Printing waits for the next Xem, so the rows
+    ''' of the old day are not printed under the new date.
     ''' </summary>
     Private Sub DTP_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP.ValueChanged
         landau = False
+        BT_in.Enabled = False
         Ngay = DTP.Text
         Ngay = Mid(Ngay, 7, 4) & Mid(Ngay, 4, 2) & Mid(Ngay, 1, 2)
         ds.Clear()

@@ -472,8 +472,8 @@ Partial Public Class frm_chinh
     Private Function LoiBiCan() As Boolean
         Dim chuoi As String = ""
         Dim ss As Integer = 0
-        ' Polls register 0041 until the value 32 or 64 is set. The loop does not call DoEvents, so
-        ' the form waits on the controller here.
+        ' Polls register 0041 until the value 32 or 64 is set. The screen stays live through
+        ' DoEvents while it waits, and a lost link ends the wait as a stop, like a fault.
         While (ss And 96) = 0   ' Trong khi chua Nha Bi Can hoac Fu Gia Bi Can thi chiu kho
             chuoi = ReadPLC("RH", "0041", "0001")
             ss = HexToDec(chuoi)
@@ -481,6 +481,8 @@ Partial Public Class frm_chinh
             If (ss And 32) Then
                 Return False
             End If
+            If Not KetNoi Then Return True
+            System.Windows.Forms.Application.DoEvents()
         End While
         ' NHUA, FUGIA BI CAN
         '  Doc so Do Thuc
@@ -527,8 +529,8 @@ Partial Public Class frm_chinh
         Dim F As New frm_loibi
         F.Show()
         MyBase.AddOwnedForm(F)
-        ' True means weighing data were read and the fault form is shown. Callers stop the start
-        ' of work on True.
+        ' True means weighing data were read and the fault form is shown, or the link was lost.
+        ' Callers stop the start of work on True.
         Return True
     End Function
 

@@ -181,6 +181,7 @@ Partial Public Class frm_chinh
                 Next
                 KhoiLuongThe = KhoiLuong.Nhua + KhoiLuong.CotLieu1 + KhoiLuong.CotLieu2 + KhoiLuong.CotLieu3 + KhoiLuong.CotLieu4 + KhoiLuong.CotLieu5 + KhoiLuong.PhuGia + KhoiLuong.SBS
                 KhoiLuongThe = Math.Round(KhoiLuongThe, 1)
+                Dim luusokhoi As Double = TS.KhoiLuongDaXuat
                 TS.KhoiLuongDaXuat = TS.KhoiLuongDaXuat + KhoiLuongThe
                 TS.SoPhieu = TS.SoPhieu + 1
                 SQLStr = "Insert into LuuXe(Ngay,Gio,Ma_CT_KH,TenCongTrinh,TenKhachHang,SoXe,SoMeThuc,NhietDoXuat,KhoiLuongXe,CotLieu1,CotLieu2,CotLieu3,CotLieu4,CotLieu5,Nhua,PhuGia,SBS,TenMac,SoPhieu,KhoiLuongDaXuat,KhoiLuongDat,NguoiVanHanh,MaLamViec,DM_CotLieu1,DM_CotLieu2,DM_CotLieu3,DM_CotLieu4,DM_CotLieu5,DM_Nhua,DM_PhuGia,DM_SBS) values" & _
@@ -203,13 +204,15 @@ Partial Public Class frm_chinh
                 ' below.
                 frmketthuc.ShowDialog()
                 ' Test runs keep no rows. Project totals and mix time are not written in this
-                ' branch.
+                ' branch, and the ticket number and delivered total go back to what they were.
                 SQLStr = "Delete from LuuXe Where MaLamViec='" & Md_chinh.MaLVin & "'"
                 cmd = New OleDbCommand(SQLStr, Cn)
                 cmd.ExecuteNonQuery()
                 SQLStr = "Delete from LuuMe Where MaLamViec='" & Md_chinh.MaLVin & "'"
                 cmd = New OleDbCommand(SQLStr, Cn)
                 cmd.ExecuteNonQuery()
+                TS.KhoiLuongDaXuat = luusokhoi
+                TS.SoPhieu = TS.SoPhieu - 1
                 ' The next truck runs in normal mode unless the next-truck step below sets test
                 ' mode from the indicator.
                 CheDoKiemTra = False

@@ -164,7 +164,7 @@ Partial Class frm_chinhND
 		'
 		Me.AcceptButton = Me.BT_chon
 		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-		Me.CancelButton = Me.BT_chon
+		Me.CancelButton = Me.BT_boqua
 		Me.ClientSize = New System.Drawing.Size(338, 203)
 		Me.Controls.Add(Me.Label5)
 		Me.Controls.Add(Me.Label4)

@@ -82,6 +82,7 @@ Public Class frm_chonmac
         Me.Close()
     End Sub
     Private Sub BT_chon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_chon.Click
+        If tab_mac.Rows.Count = 0 Then Exit Sub
         Dim Bientam As Integer
         Bientam = DG_mac.CurrentRowIndex
         TS.TenMac = DG_mac.Item(Bientam, 0)
@@ -194,8 +195,9 @@ Public Class frm_chonmac
                     cmd.Parameters.Clear()
                 End If
                 If RB_suamac.Checked = True Then
-                    ' The row to update is found by the name shown in the locked name box.
-                    SQLStr = "Update Mac Set Nhua='" & CStr(macMoi.Nhua) & "',PhuGia='" & CStr(macMoi.PhuGia) & "',SBS='" & CStr(macMoi.SBS) & "',CotLieu1='" & CStr(macMoi.CotLieu1) & "',CotLieu2='" & CStr(macMoi.CotLieu2) & "',CotLieu3='" & CStr(macMoi.CotLieu3) & "',CotLieu4='" & CStr(macMoi.CotLieu4) & "',CotLieu5='" & CStr(macMoi.CotLieu5) & "' Where TenMac=?"
+                    ' The row to update is found by the name shown in the locked name box. As in the
+                    ' delete, the stored name is trimmed, so names saved with trailing spaces match.
+                    SQLStr = "Update Mac Set Nhua='" & CStr(macMoi.Nhua) & "',PhuGia='" & CStr(macMoi.PhuGia) & "',SBS='" & CStr(macMoi.SBS) & "',CotLieu1='" & CStr(macMoi.CotLieu1) & "',CotLieu2='" & CStr(macMoi.CotLieu2) & "',CotLieu3='" & CStr(macMoi.CotLieu3) & "',CotLieu4='" & CStr(macMoi.CotLieu4) & "',CotLieu5='" & CStr(macMoi.CotLieu5) & "' Where trim(TenMac)=?"
                     cmd.CommandText = SQLStr
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@TenMac", macMoi.TenMac)
@@ -210,6 +212,8 @@ Public Class frm_chonmac
     Private Sub RB_suamac_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_suamac.CheckedChanged
         Dim Bientam As Integer
         If RB_suamac.Checked = True Then
+            ' With no stored grades the grid has no row to show.
+            If tab_mac.Rows.Count = 0 Then Exit Sub
             Bientam = DG_mac.CurrentRowIndex
             TB_tenmac.Text = DG_mac.Item(Bientam, 0)
             TB_nhua.Text = DG_mac.Item(Bientam, 1)

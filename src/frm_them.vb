@@ -122,9 +122,10 @@ Public Class frm_them
                 makh = 1
             Else
                 For Each dr In tab_khachhang.Rows
-                    ' Both sides are trimmed, so names that differ only in outer spaces count as
+                    ' Both sides are trimmed and compared without regard to case, as the database
+                    ' compares them, so names that differ only in outer spaces or in case count as
                     ' duplicates.
-                    If tenkh = Trim(dr("TenKhachHang")) Then
+                    If UCase(tenkh) = UCase(Trim(dr("TenKhachHang"))) Then
                         MsgBox("Tên khách hàng đã có trong danh sách, nhập tên khác", MsgBoxStyle.Information, "Thông báo")
                         TB_khachhang.Select()
                         Exit Sub
@@ -180,7 +181,7 @@ Public Class frm_them
                 macongtrinh = 1
             Else
                 For Each dr In tab_congtrinh.Rows
-                    If tencongtrinh = Trim(dr("TenCongTrinh")) Then
+                    If UCase(tencongtrinh) = UCase(Trim(dr("TenCongTrinh"))) Then
                         MsgBox("Tên công trình đã có trong danh sách, nhập tên khác", MsgBoxStyle.Information, "Thông báo")
                         TB_congtrinh.Select()
                         Exit Sub
@@ -230,7 +231,7 @@ Public Class frm_them
                 masoxe = 1
             Else
                 For Each dr In tab_soxe.Rows
-                    If soxe = Trim(dr("SoXe")) Then
+                    If UCase(soxe) = UCase(Trim(dr("SoXe"))) Then
                         MsgBox("Biển số xe đã có trong danh sách, nhập số xe khác", MsgBoxStyle.Information, "Thông báo")
                         TB_soxe.Select()
                         Exit Sub

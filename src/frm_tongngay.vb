@@ -199,7 +199,8 @@ Public Class frm_tongngay
 
     Private Sub PD_thongke_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PD_thongke.PrintPage
         ' The mode and the date are read when printing happens, but the sums, TenKH and TenCT come
-        ' from the last Xem. Printing is enabled only after a Xem that found rows.
+        ' from the last Xem. Printing is enabled only after a Xem that found rows, and a new date
+        ' disables it again.
         If rb_khachhang.Checked = True Then
             e.Graphics.DrawString("THỐNG KÊ TỔNG SỐ LIỆU THEO KHÁCH HÀNG TRONG NGÀY", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 120, 40)
             e.Graphics.DrawString("Khách hàng:                  " & TenKH, New Font("Arial", 12, FontStyle.Italic), Brushes.Black, 100, 100)
@@ -248,6 +249,8 @@ Public Class frm_tongngay
 
     Private Sub DTP_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP.ValueChanged
         landau = False
+        ' The shown sums belong to the old date, so printing waits for the next Xem.
+        BT_in.Enabled = False
         Ngay = DTP.Text
         Ngay = Mid(Ngay, 7, 4) & Mid(Ngay, 4, 2) & Mid(Ngay, 1, 2)
         ' Clear the old day's names first, or the refill would append to them.

@@ -266,6 +266,8 @@ Public Class frm_tongthang
     End Sub
 
     Private Sub DTP2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTP2.ValueChanged
+        ' The shown sums belong to the old dates, so printing waits for the next Xem.
+        BT_in.Enabled = False
         NgayDau = Trim(DTP1.Text)
         NgayCuoi = Trim(DTP2.Text)
         NgayD = NgayDau
@@ -282,10 +284,11 @@ Public Class frm_tongthang
     End Sub
 
     ''' <summary>
-    ''' Only the date strings are updated here. The customer and project lists are reloaded only
-    ''' when the end date changes.
+    ''' Only the date strings are updated here, and printing waits for the next Xem. The customer
+    ''' and project lists are reloaded only when the end date changes.
     ''' </summary>
     Private Sub DTP1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTP1.ValueChanged
+        BT_in.Enabled = False
         NgayDau = Trim(DTP1.Text)
         NgayCuoi = Trim(DTP2.Text)
         NgayD = NgayDau

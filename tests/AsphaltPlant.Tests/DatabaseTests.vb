@@ -30,6 +30,33 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ChonMacOpensOnAnEmptyListAndEditsANameStoredWithSpaces()
+        Using New NhaMayThu()
+            NhaMayThu.Sql("delete from Mac")
+            Dim f As New frm_chonmac()
+            f.Show()
+            ' With nothing to choose, Chọn mác does nothing; the first recipe is then made here.
+            f.BT_chon.PerformClick()
+            f.RB_taomoi.Checked = True
+            f.TB_tenmac.Text = "BTN12"
+            f.TB_nhua.Text = "55" : f.TB_phugia.Text = "15" : f.TB_SBS.Text = "4"
+            f.TB_cl1.Text = "300" : f.TB_cl2.Text = "250" : f.TB_cl3.Text = "200" : f.TB_cl4.Text = "130" : f.TB_cl5.Text = "50"
+            f.BT_them.PerformClick()
+            Assert.Equal({"BTN12"}, NhaMayThu.Sql("select TenMac from Mac").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            f.Close()
+
+            ' An edit finds a recipe whose stored name has trailing spaces.
+            NhaMayThu.Sql("update Mac set TenMac = 'BTN12  '")
+            f = New frm_chonmac()
+            f.Show()
+            f.TB_cl1.Text = "250" : f.TB_cl5.Text = "100"
+            f.BT_them.PerformClick()
+            Assert.Equal(250.0, NhaMayThu.Sql("select CotLieu1 from Mac").Rows(0)(0))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RecipeRulesRejectABadTotalTooMuchSbsAndATakenName()
         Using New NhaMayThu()
             Dim f As New frm_chonmac()
@@ -59,6 +86,10 @@ Public Class DatabaseTests
             f.TB_khachhang.Text = "Công ty A" : f.BT_KH_them.PerformClick()
             f.TB_khachhang.Text = "Công ty B" : f.BT_KH_them.PerformClick()
             Dim thongBao As List(Of String) = HopThoai.TraLoi(DialogResult.OK, Sub() f.BT_KH_them.PerformClick())
+            Assert.Equal({"Tên khách hàng đã có trong danh sách, nhập tên khác"}, thongBao)
+            ' The database compares names without regard to case, and so does the check.
+            f.TB_khachhang.Text = "CÔNG TY B"
+            thongBao = HopThoai.TraLoi(DialogResult.OK, Sub() f.BT_KH_them.PerformClick())
             Assert.Equal({"Tên khách hàng đã có trong danh sách, nhập tên khác"}, thongBao)
             f.TabControl1.SelectedTab = f.TP_congtrinh
             f.TB_congtrinh.Text = "Quốc lộ 1" : f.BT_CT_them.PerformClick()

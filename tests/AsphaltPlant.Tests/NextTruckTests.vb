@@ -28,6 +28,42 @@ Public Class NextTruckTests
     End Sub
 
     <Fact>
+    Public Sub NewPairsChosenAgainWithoutTheLinkAreStoredOnceEach()
+        Using New NhaMayThu()
+            DanhMuc()
+            NhaMayThu.Sql("insert into KhachHang values (2, 'Công ty B', '01/12/2026')")
+            Dim f As New frm_Mac_ThamSo_Next()
+            f.Show()
+            f.CB_khachhang.Text = "Công ty A" : f.CB_congtrinh.Text = "Quốc lộ 1" : f.TB_some.Text = "5"
+            Dim thongBao As List(Of String) = HopThoai.TraLoi(DialogResult.OK, Sub()
+                                                                                   f.BT_chon.PerformClick()
+                                                                                   f.BT_chon.PerformClick()
+                                                                                   f.CB_khachhang.Text = "Công ty B"
+                                                                                   f.BT_chon.PerformClick()
+                                                                               End Sub)
+            Assert.Equal(Enumerable.Repeat("Không kết nối được với thiết bị", 3), thongBao)
+            Dim ctkh As DataTable = NhaMayThu.Sql("select Ma_CT_KH, TenKhachHang from CongTrinh_KhachHang order by Ma_CT_KH")
+            Assert.Equal({"1 Công ty A", "2 Công ty B"}, ctkh.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NextTruckFormOpensWithNoRecipesAndChoosesNothing()
+        Using New NhaMayThu()
+            DanhMuc()
+            NhaMayThu.Sql("delete from Mac")
+            Dim f As New frm_Mac_ThamSo_Next()
+            f.Show()
+            f.CB_khachhang.Text = "Công ty A" : f.CB_congtrinh.Text = "Quốc lộ 1"
+            f.BT_chon.PerformClick()
+            Assert.False(XeNext)
+            Assert.Equal(0, NhaMayThu.Sql("select * from CongTrinh_KhachHang").Rows.Count)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NextTruckWithNoCustomerChangesNothing()
         Using New NhaMayThu()
             NhaMayThu.Sql("insert into CongTrinh values (1, 'Quốc lộ 1', '01/12/2026')")

@@ -79,6 +79,89 @@ Public Class PlcTests
     End Sub
 
     <Fact>
+    Public Sub ATestRunTruckLeavesTheTicketNumberAndTheDeliveredTotalAsTheyWere()
+        Using plant As New NhaMayThu(khoiDong:=False)
+            NhaMayThu.Sql("update ThamSo set Ma_CT_KH = 3")
+            NhaMayThu.Sql("insert into CongTrinh_KhachHang values (3, 1, 'Quốc lộ 1', 1, 'Công ty A', 5000, 50000, 4)")
+            plant.DatTu("HR0007 0020")
+            plant.DatTu("HR0009 0002")
+            plant.DatTu("HR0041 0020")
+            Using f As New frm_chinh()
+                f.Show()
+                NhaMayThu.ChoDen(Function() KetNoi)
+                f.MI_chedo.PerformClick()
+                Dim daKetThuc As Boolean = False
+                Dim nhip As New Timer With {.Interval = 200}
+                AddHandler nhip.Tick, Sub()
+                                          ' The test run's ticket opens as a dialog; the operator closes it.
+                                          For Each ve As frm_ketthucme In Application.OpenForms.OfType(Of frm_ketthucme)().ToArray()
+                                              ve.Close()
+                                          Next
+                                          If Not f.MI_LamViec.Enabled OrElse daKetThuc Then Return
+                                          daKetThuc = True
+                                          plant.DatTu("DM2300 0830 0001 0300 0250 0200 0150 0100 0452 0150 0125 0160 0165 0170")
+                                          plant.DatTu("HR0010 0001")
+                                          plant.DatTu("HR0007 0021")
+                                      End Sub
+                HopThoai.TraLoi(DialogResult.Yes, Sub()
+                                                      nhip.Start()
+                                                      f.MI_start.PerformClick()
+                                                  End Sub)
+                nhip.Dispose()
+                Assert.True(daKetThuc)
+                Assert.Equal(0, NhaMayThu.Sql("select * from LuuXe").Rows.Count)
+                Assert.Equal(4, TS.SoPhieu)
+                Assert.Equal(5000.0, TS.KhoiLuongDaXuat)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WaitingForTheWeighingStateKeepsTheScreenLiveAndALostLinkStopsTheStart()
+        Using plant As New NhaMayThu(khoiDong:=False)
+            plant.DatTu("HR0007 0020")
+            plant.DatTu("HR0009 0002")
+            ' HR0041 stays 0000: the controller has not reported its weighing state yet.
+            Using f As New frm_chinh()
+                f.Show()
+                NhaMayThu.ChoDen(Function() KetNoi)
+                Dim daNgat As Boolean = False, daCuu As Boolean = False
+                Dim nhip As New Timer With {.Interval = 200}
+                AddHandler nhip.Tick, Sub()
+                                          ' The start is past its prompt and its parameters and waits on 0041.
+                                          If daNgat OrElse Not f.D_lamviec.TrangThaiDen OrElse f.MI_LamViec.Enabled Then Return
+                                          daNgat = True
+                                          plant.NgatPLC()
+                                      End Sub
+                ' Should the screen stay frozen, the controller reports its state after a while and
+                ' the link goes later, so that the test ends either way.
+                Dim canh As New Threading.Thread(Sub()
+                                                     For i As Integer = 1 To 80
+                                                         If daNgat Then Return
+                                                         Threading.Thread.Sleep(100)
+                                                     Next
+                                                     daCuu = True
+                                                     plant.DatTu("HR0041 0020")
+                                                     Threading.Thread.Sleep(2000)
+                                                     plant.NgatPLC()
+                                                 End Sub)
+                canh.Start()
+                Dim thongBao As List(Of String) = HopThoai.TraLoi(DialogResult.Yes, Sub()
+                                                                                        nhip.Start()
+                                                                                        f.MI_start.PerformClick()
+                                                                                    End Sub)
+                nhip.Dispose()
+                canh.Join()
+                Assert.False(daCuu)
+                Assert.Equal({"Bạn thực sự muốn bắt đầu làm việc chưa ?"}, thongBao)
+                Assert.False(KetNoi)
+                Assert.False(f.D_lamviec.TrangThaiDen)
+                Assert.False(f.MI_LamViec.Enabled)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MixingTimeIsWrittenWithinItsRangeAndNotWithoutTheLink()
         Using plant As New NhaMayThu(khoiDong:=False)
             Using f As New frm_chinh()

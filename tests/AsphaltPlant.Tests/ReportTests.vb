@@ -36,6 +36,18 @@ Public Class ReportTests
             Assert.Equal(2, f.DataGrid1.VisibleRowCount)
             f.DataGrid1.CurrentRowIndex = 1
             Assert.Equal(1, f.DataGrid1.CurrentRowIndex)
+            ' Another day with loads prints nothing until it is viewed.
+            f.DTP.Value = New Date(2026, 12, 16)
+            Assert.False(f.BT_in.Enabled)
+            f.BT_xem.PerformClick()
+            Assert.True(f.BT_in.Enabled)
+            ' A view that finds nothing leaves nothing of the earlier one to print or open.
+            f.rb_khachhang.Checked = True
+            f.CB_khachhang.Text = "Công ty B"
+            Dim thongBao As List(Of String) = HopThoai.TraLoi(DialogResult.OK, Sub() f.BT_xem.PerformClick())
+            Assert.Equal({"Không có số liệu lưu trữ !"}, thongBao)
+            Assert.False(f.BT_in.Enabled)
+            Assert.False(f.BT_xe.Visible)
         End Using
     End Sub
 
@@ -52,6 +64,10 @@ Public Class ReportTests
             Assert.Equal("1000.5", f.LB_tong.Text)
             Assert.Equal("900.5", f.LB_cl1.Text)
             Assert.Equal("Công ty A", f.LB_khachhang.Text)
+            ' The sums shown belong to the viewed day: another day prints nothing until it is viewed.
+            Assert.True(f.BT_in.Enabled)
+            f.DTP.Value = New Date(2026, 12, 16)
+            Assert.False(f.BT_in.Enabled)
         End Using
     End Sub
 
@@ -67,6 +83,8 @@ Public Class ReportTests
             Assert.Equal("3400.5", f.LB_tong.Text)
             Assert.Equal("286.5", f.LB_nuoc.Text)
             Assert.True(f.BT_in.Enabled)
+            f.DTP2.Value = New Date(2026, 12, 16)
+            Assert.False(f.BT_in.Enabled)
         End Using
     End Sub
 End Class
