@@ -105,7 +105,7 @@ Module Md_chinh
     End Structure
 
     'Sau khi xuat nhua thi pit tong nen
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     Public Sub KhoiTaoHeThong()
         Dim Folder, id As String
@@ -143,7 +143,9 @@ Module Md_chinh
             Try
                 Cn.Open()
             Catch ex As OleDbException
+                ' As with a missing file, the program cannot go on without its database.
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Thông báo")
+                End
             End Try
         End If
 

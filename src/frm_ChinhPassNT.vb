@@ -28,7 +28,7 @@ Public Class frm_ChinhPassNT
             MsgBox("Password phải là số có 4 chữ số", 64, "Thông báo")
             Exit Sub
         Else
-            pass = TB_passmoi.Text
+            pass = Trim(TB_passmoi.Text)
         End If
         'Kiem tra chuỗi nhâp vào có phải là số hay ko
         i = 1

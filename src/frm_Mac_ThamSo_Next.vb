@@ -336,14 +336,14 @@ Public Class frm_Mac_ThamSo_Next
         '********************************************** CACH LAM MOI ***********************************************
         TS_Next.SoPhieu = luusophieu
         TS_Next.KhoiLuongDaXuat = luusokhoi
-        ' The batch mass is rejected when empty or above 1800. A whole number up to 1800 fits the
-        ' 4-character PLC field.
-        If TB_sokhoi.Text = "" Or Val(TB_sokhoi.Text) > 1800 Then
+        ' The batch mass is rejected when empty, not above zero or above 1800. A whole number up to
+        ' 1800 fits the 4-character PLC field.
+        If TB_sokhoi.Text = "" Or Val(TB_sokhoi.Text) <= 0 Or Val(TB_sokhoi.Text) > 1800 Then
             MsgBox("Nhập sai khối lượng mẻ", MsgBoxStyle.Information, "Thông báo")
             TB_sokhoi.Select()
             Exit Sub
         End If
-        If TB_some.Text = "" Or Val(TB_some.Text) <= 0 Or Val(TB_some.Text) > 99 Then
+        If TB_some.Text = "" Or Val(TB_some.Text) < 1 Or Val(TB_some.Text) > 99 Then
             MsgBox("Nhập sai số mẻ (1->99)", MsgBoxStyle.Information, "Thông báo")
             TB_some.Select()
             Exit Sub

@@ -294,11 +294,11 @@ Public Class frm_ketthucme
             e.Graphics.DrawString(Str(tb_luume.Rows(i - 1).Item("SBS")), FontNhat, Brushes.Black, x_cot1 + 9 * kho_cot, y_tieude + i_in * 20)
             e.Graphics.DrawString(Str(tb_luume.Rows(i - 1).Item("Tong")), FontNhat, Brushes.Black, x_cot1 + 10 * kho_cot, y_tieude + i_in * 20)
 
-            ' A page ends after row i when i is a multiple of 25 or when i - 25 is a multiple of
-            ' 45, so breaks fall after rows 25, 50, 70, 75 and so on. LuuSome = i + 1 makes the
-            ' next PrintPage call resume at the following row, and Exit Sub keeps the totals and
-            ' signature block for the last page only.
-            If (i Mod 25 = 0 Or (i - 25) Mod 45 = 0) Then
+            ' A page ends after row 25 and then after every further 45 rows, so breaks fall after
+            ' rows 25, 70, 115 and so on. LuuSome = i + 1 makes the next PrintPage call resume at
+            ' the following row, and Exit Sub keeps the totals and signature block for the last
+            ' page only.
+            If ((i - 25) Mod 45 = 0) Then
                 e.HasMorePages = True
                 Trangdau = False
                 SoTrang = SoTrang + 1

@@ -115,14 +115,14 @@ Public Class frm_thamso
         TS.SoPhieu = luusophieu
         TS.KhoiLuongDaXuat = luusokhoi
         '----------------------Kiem tra du lieu ----------------------
-        If TB_sokhoi.Text = "" Or Val(TB_sokhoi.Text) > 1800 Then
+        If TB_sokhoi.Text = "" Or Val(TB_sokhoi.Text) <= 0 Or Val(TB_sokhoi.Text) > 1800 Then
             MsgBox("Nhập sai khối lượng mẻ", MsgBoxStyle.Information, "Thông báo")
             TB_sokhoi.Select()
             Exit Sub
         End If
 
         ' Batch count must be between 1 and 99.
-        If TB_some.Text = "" Or Val(TB_some.Text) <= 0 Or Val(TB_some.Text) > 99 Then
+        If TB_some.Text = "" Or Val(TB_some.Text) < 1 Or Val(TB_some.Text) > 99 Then
             MsgBox("Nhập sai số mẻ (1->99)", MsgBoxStyle.Information, "Thông báo")
             TB_some.Select()
             Exit Sub
