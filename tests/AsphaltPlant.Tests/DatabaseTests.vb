@@ -1,5 +1,14 @@
 ''' <summary>The database half of the jobs, through the forms' and the module's own code.</summary>
 Public Class DatabaseTests
+    ''' <summary>Makes a recipe in the open frm_chonmac whose parts add up to 1000.</summary>
+    Private Shared Sub TaoMac(ByVal f As frm_chonmac, ByVal ten As String)
+        f.RB_taomoi.Checked = True
+        f.TB_tenmac.Text = ten
+        f.TB_nhua.Text = "55" : f.TB_phugia.Text = "15" : f.TB_SBS.Text = "4.56"
+        f.TB_cl1.Text = "300" : f.TB_cl2.Text = "250" : f.TB_cl3.Text = "200" : f.TB_cl4.Text = "130" : f.TB_cl5.Text = "50"
+        f.BT_them.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub RecipeSavedInChonMacIsReadBackAtStartUp()
         Using New NhaMayThu()
@@ -7,11 +16,7 @@ Public Class DatabaseTests
             f.Show()
             ' The shipped recipe goes first, so that the new ones are the grid's only rows.
             f.BT_xoa.PerformClick()
-            f.RB_taomoi.Checked = True
-            f.TB_tenmac.Text = "BTN12"
-            f.TB_nhua.Text = "55" : f.TB_phugia.Text = "15" : f.TB_SBS.Text = "4.56"
-            f.TB_cl1.Text = "300" : f.TB_cl2.Text = "250" : f.TB_cl3.Text = "200" : f.TB_cl4.Text = "130" : f.TB_cl5.Text = "50"
-            f.BT_them.PerformClick()
+            TaoMac(f, "BTN12")
             ' A second recipe saved in the same open form is the one that a click then chooses.
             f.RB_taomoi.Checked = True
             f.TB_tenmac.Text = "BTN15" : f.TB_cl1.Text = "250" : f.TB_cl2.Text = "300"
@@ -37,11 +42,7 @@ Public Class DatabaseTests
             f.Show()
             ' With nothing to choose, Chọn mác does nothing; the first recipe is then made here.
             f.BT_chon.PerformClick()
-            f.RB_taomoi.Checked = True
-            f.TB_tenmac.Text = "BTN12"
-            f.TB_nhua.Text = "55" : f.TB_phugia.Text = "15" : f.TB_SBS.Text = "4"
-            f.TB_cl1.Text = "300" : f.TB_cl2.Text = "250" : f.TB_cl3.Text = "200" : f.TB_cl4.Text = "130" : f.TB_cl5.Text = "50"
-            f.BT_them.PerformClick()
+            TaoMac(f, "BTN12")
             Assert.Equal({"BTN12"}, NhaMayThu.Sql("select TenMac from Mac").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             f.Close()
 

@@ -1,5 +1,17 @@
 ''' <summary>The PLC half of the jobs: the program's own code, Rs232 and the PLC stand-in on a pty pair.</summary>
 Public Class PlcTests
+    ''' <summary>
+    ''' A plant ready to start a truck: the chosen customer and project have 4 tickets and 5000 kg
+    ''' delivered, and the PLC reports the mixer ready and no weighing fault.
+    ''' </summary>
+    Private Shared Sub SanSang(ByVal plant As NhaMayThu)
+        NhaMayThu.Sql("update ThamSo set Ma_CT_KH = 3")
+        NhaMayThu.Sql("insert into CongTrinh_KhachHang values (3, 1, 'Quốc lộ 1', 1, 'Công ty A', 5000, 50000, 4)")
+        plant.DatTu("HR0007 0020")
+        plant.DatTu("HR0009 0002")
+        plant.DatTu("HR0041 0020")
+    End Sub
+
     <Fact>
     Public Sub StatusWordsShowOnTheMainScreen()
         Using plant As New NhaMayThu(khoiDong:=False)
@@ -26,11 +38,7 @@ Public Class PlcTests
     <Fact>
     Public Sub StartingWorkSendsTheParametersAndTheEndOfTruckSavesItsBatches()
         Using plant As New NhaMayThu(khoiDong:=False)
-            NhaMayThu.Sql("update ThamSo set Ma_CT_KH = 3")
-            NhaMayThu.Sql("insert into CongTrinh_KhachHang values (3, 1, 'Quốc lộ 1', 1, 'Công ty A', 5000, 50000, 4)")
-            plant.DatTu("HR0007 0020")
-            plant.DatTu("HR0009 0002")
-            plant.DatTu("HR0041 0020")
+            SanSang(plant)
             Using f As New frm_chinh()
                 f.Show()
                 NhaMayThu.ChoDen(Function() KetNoi)
@@ -81,11 +89,7 @@ Public Class PlcTests
     <Fact>
     Public Sub ATestRunTruckLeavesTheTicketNumberAndTheDeliveredTotalAsTheyWere()
         Using plant As New NhaMayThu(khoiDong:=False)
-            NhaMayThu.Sql("update ThamSo set Ma_CT_KH = 3")
-            NhaMayThu.Sql("insert into CongTrinh_KhachHang values (3, 1, 'Quốc lộ 1', 1, 'Công ty A', 5000, 50000, 4)")
-            plant.DatTu("HR0007 0020")
-            plant.DatTu("HR0009 0002")
-            plant.DatTu("HR0041 0020")
+            SanSang(plant)
             Using f As New frm_chinh()
                 f.Show()
                 NhaMayThu.ChoDen(Function() KetNoi)
