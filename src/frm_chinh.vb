@@ -1,9 +1,13 @@
 Imports System.Data.OleDb
+Imports ToolOPC.Group
+Imports Microsoft.Win32
 
 
 Partial Public Class frm_chinh
     Inherits System.Windows.Forms.Form
 
+#Region "Khai bao bien chung"
+#Region "declare variable"
     Private DM As Mac                   'Dinh muc
     Private KLthuc As Mac               'Khoi luong thuc tren thung can
     ''' <summary>
@@ -36,6 +40,8 @@ Partial Public Class frm_chinh
     ''' to even, so 160.5 becomes 160 and 161.5 becomes 162.
     ''' </summary>
     Private NhietDoXuat, NDnhua, NDTang, NDcotlieu, NDLocBui As Integer
+#End Region
+#End Region
 
 
     ''' <summary>
