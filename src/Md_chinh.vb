@@ -293,7 +293,6 @@ Module Md_chinh
     Public Function ReadPLC(ByVal command As String, ByVal wordbegin As String, ByVal wordnum As String) As String
         Dim StrGui, StrNhan, KetQua, StrCheck1, StrCheck2 As String
         Dim socount, dodai As Long
-        Dim loi As Boolean
 
         'gui cong
         StrGui = "@00" & command & wordbegin & wordnum
@@ -314,7 +313,6 @@ Module Md_chinh
                 KetNoi = False
                 Return ""
             End If
-            loi = True
         End If
 
         'doc byte thu hai thanh cong neu bang 0 O
@@ -357,7 +355,6 @@ Module Md_chinh
     Public Function WritePLC(ByVal command As String, ByVal wordbegin As String, ByVal worddata As String) As Boolean
         Dim StrGui, StrNhan, StrCheck1, StrCheck2 As String
         Dim socount, dodai As Integer
-        Dim loi As Boolean
 
         'gui cong
         StrGui = "@00" & command & wordbegin & worddata
@@ -378,7 +375,6 @@ Module Md_chinh
                 KetNoi = False
                 Return False
             End If
-            loi = True
         End If
 
         'doc byte thu hai thanh cong neu bang 0 O
@@ -415,7 +411,6 @@ Module Md_chinh
     Public Function ForcedBit(ByVal command As String, ByVal Name As String, ByVal wordadd As String, ByVal bit As String) As Boolean
         Dim StrGui, StrNhan, StrCheck1, StrCheck2 As String
         Dim socount, dodai As Integer
-        Dim loi As Boolean
 
         'gui cong
         StrGui = "@00" & command & Name & wordadd & bit
@@ -436,7 +431,6 @@ Module Md_chinh
                 KetNoi = False
                 Return False
             End If
-            loi = True
         End If
 
         'doc byte thu hai thanh cong neu bang 0 O
@@ -498,7 +492,6 @@ Module Md_chinh
     Public Function ConectPLC() As Boolean
         Dim StrGui, StrNhan, StrCheck1, StrCheck2 As String
         Dim socount As Integer
-        Dim loi As Boolean
 
         'gui cong
         StrGui = "@00TSCOM"
@@ -521,7 +514,6 @@ Module Md_chinh
                     KetNoi = False
                     Return False
                 End If
-                loi = True
             End If
 
             'doc byte tiep theo cho den loi

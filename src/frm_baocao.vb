@@ -220,7 +220,6 @@ Public Class frm_baocao
     End Sub
 
     Private Sub PD_thongke_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PD_thongke.PrintPage
-        Dim ThongkeXe As String
         Dim X As Integer = 50
         Dim X1 As Integer = 470
         Dim Y1 As Integer = 60

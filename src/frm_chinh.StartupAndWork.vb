@@ -391,7 +391,6 @@ Partial Public Class frm_chinh
     End Function
     Private Sub ThietLapBit(ByVal TrangThai As Integer)
         Dim TrangThaiHex As String
-        Dim KetQua As Boolean
         ' The state is sent as four hex digits, e.g. 5 becomes "0005". The write result is not
         ' checked.
         TrangThaiHex = Hex(TrangThai)
@@ -400,7 +399,7 @@ Partial Public Class frm_chinh
         End While
         '
         SetPLCMode("02")
-        KetQua = WritePLC("WH", "0040", TrangThaiHex)
+        WritePLC("WH", "0040", TrangThaiHex)
         SetPLCMode("03")
     End Sub
     Private Function KiemTraTTLamViec() As Boolean

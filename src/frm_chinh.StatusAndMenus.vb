@@ -478,7 +478,7 @@ Partial Public Class frm_chinh
     ''' word 17 bit 16.
     ''' </summary>
     Private Sub TrangThai_CheDo_CanXa(ByVal nhan As String)
-        Dim cc, ccc As Integer
+        Dim cc As Integer
         cc = HexToDec(Mid(nhan, 5, 4))
         If (cc And 8) Then
             CheDoXaCan = True
@@ -497,7 +497,6 @@ Partial Public Class frm_chinh
 
         ''TB CAN
         cc = HexToDec(Mid(nhan, 17, 4))
-        ccc = cc
         If (cc And 1) Then
             Den_CAN_CL5.BackColor = mau_ON
         Else
@@ -513,7 +512,6 @@ Partial Public Class frm_chinh
         ' Word 21 bits 1-128 map in order to: asphalt, CL1 to CL4 and additive weighing, then
         ' asphalt and aggregate discharge.
         cc = HexToDec(Mid(nhan, 21, 4))
-        ccc = cc
         If (cc And 1) Then
             Den_CAN_NH.BackColor = mau_ON
         Else

@@ -8,8 +8,8 @@ Partial Public Class frm_chinh
     ''' end of a truck. It returns True only when one of these was handled, and False otherwise.
     ''' </summary>
     Private Function TrangThaiHeThong() As Boolean
-        Dim Giatri1, A1ON1, A1ON2, STR1, STR2, STR3 As String
-        Dim iSoMeDaLam, SoxeDaLam, k As Integer
+        Dim Giatri1, STR1 As String
+        Dim iSoMeDaLam, SoxeDaLam As Integer
         Dim KhoiLuongThe As Double
         TrangThaiHeThong = False
         Giatri1 = ""
