@@ -1,4 +1,4 @@
-''' <summary>The database half of the jobs, through the forms' and the module's own code.</summary>
+''' <summary>The database work: recipes, customers, trucks and parameters, through the forms' and the module's own code.</summary>
 Public Class DatabaseTests
     ''' <summary>Makes a recipe in the open frm_chonmac whose parts add up to 1000.</summary>
     Private Shared Sub TaoMac(ByVal f As frm_chonmac, ByVal ten As String)

@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>The Host Link rules that every PLC job rests on.</summary>
+''' <summary>The Host Link rules that every exchange with the PLC rests on.</summary>
 Public Class HostLinkTests
     <Fact>
     Public Sub ChecksumIsTheXorOfTheFrameAsTwoUpperCaseHexDigits()

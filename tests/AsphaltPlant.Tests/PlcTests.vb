@@ -1,4 +1,4 @@
-''' <summary>The PLC half of the jobs: the program's own code, Rs232 and the PLC stand-in on a pty pair.</summary>
+''' <summary>The work with the PLC, through the program's own code, Rs232 and the PLC stand-in on a pty pair.</summary>
 Public Class PlcTests
     ''' <summary>
     ''' A plant ready to start a truck: the chosen customer and project have 4 tickets and 5000 kg
