@@ -24,7 +24,7 @@ Module Md_chinh
     'Cau truc Trang thai tat ca tat tron
     Public Structure BiCan
         Public CotLieuThuc As Double
-        Public CotLlieuHienTai As Double
+        Public CotLieuHienTai As Double
         Public NhuaThuc As Double
         Public NhuaHienTai As Double
         Public FuGiaThuc As Double

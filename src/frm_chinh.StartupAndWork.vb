@@ -495,7 +495,7 @@ Partial Public Class frm_chinh
         '  Doc so Do hien tai Hien Tai
 
         chuoi = ReadPLC("RH", "0001", "0007")
-        Bi.CotLlieuHienTai = Val(Mid$(chuoi, 1, 4))
+        Bi.CotLieuHienTai = Val(Mid$(chuoi, 1, 4))
         Bi.NhuaHienTai = Val(Mid$(chuoi, 5, 4)) / 10
         Bi.FuGiaHienTai = Val(Mid$(chuoi, 9, 4)) / 10
         Bi.SBSHienTai = Val(Mid$(chuoi, 13, 4)) / 100

@@ -15,7 +15,7 @@ Public Class frm_loibi
         LB_XM_thuc.Text = Bi.FuGiaThuc
         LB_SBS_thuc.Text = Bi.SBSThuc
 
-        LB_CL_hientai.Text = Bi.CotLlieuHienTai
+        LB_CL_hientai.Text = Bi.CotLieuHienTai
         LB_NC_hientai.Text = Bi.NhuaHienTai
         LB_XM_hientai.Text = Bi.FuGiaHienTai
         LB_SBS_hientai.Text = Bi.SBSHienTai
