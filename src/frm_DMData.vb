@@ -6,7 +6,7 @@ Public Class frm_DMData
     ''' <summary>
     ''' BT_chon starts disabled so that a write through it needs Sửa first.
     ''' </summary>
-    Private Sub frm_D2150_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_DMData_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BT_chon.Enabled = False
         Button1.Enabled = True
     End Sub

@@ -756,10 +756,10 @@ Partial Public Class frm_chinh
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
-        Dim Frmti_tung As frm_gioihanND
-        Frmti_tung = New frm_gioihanND
-        Frmti_tung.Show()
-        Me.AddOwnedForm(Frmti_tung)
+        Dim fm_gioihanND As frm_gioihanND
+        fm_gioihanND = New frm_gioihanND
+        fm_gioihanND.Show()
+        Me.AddOwnedForm(fm_gioihanND)
     End Sub
 
     ''' <summary>

@@ -18,7 +18,7 @@ Public Class frm_tongngay
         'Add any initialization after the InitializeComponent() call
     End Sub
 
-    Private Sub frm_baocao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_tongngay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TenKH = TS.KhachHang
         TenCT = TS.CongTrinh
         ' The format must be set before DTP.Text is read, because every later Mid offset assumes

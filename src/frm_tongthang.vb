@@ -21,7 +21,7 @@ Public Class frm_tongthang
     ''' is still bound to the combo boxes and the results panel is not hidden.
     ''' </summary>
     Dim landau As Boolean = True
-    Private Sub frm_baocao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_tongthang_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TenKH = TS.KhachHang
         TenCT = TS.CongTrinh
         NgayDau = Trim(DTP1.Text)
