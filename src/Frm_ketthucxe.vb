@@ -18,7 +18,7 @@ Public Class frm_ketthucxe
         ' filled rows.
         dbAdaptr.TableMappings.Add("Table", "LuuXe")
         cmd = New OleDb.OleDbCommand(SQLStr, Cn)
-        cmd.Parameters.AddWithValue("MaLamViec", CStr(MaLVin))
+        cmd.Parameters.AddWithValue("MaLamViec", MaLVin)
         cmd.CommandType = CommandType.Text
         dbAdaptr.SelectCommand = cmd
         dbAdaptr.Fill(ds)
@@ -180,7 +180,7 @@ Public Class frm_ketthucxe
         cmd.Parameters.AddWithValue("SoPhieu", CStr(LX.SoPhieu))
         cmd.Parameters.AddWithValue("NhietDoXuat", CStr(LX.NhietDoXuat))
         cmd.Parameters.AddWithValue("KhoiLuongDaXuat", CStr(LX.KhoiLuongDaXuat))
-        cmd.Parameters.AddWithValue("MaLamViec", CStr(MaLVin))
+        cmd.Parameters.AddWithValue("MaLamViec", MaLVin)
         ' The update is sent before any printing, so the edits are stored even if printing then
         ' fails.
         cmd.ExecuteNonQuery()

@@ -429,10 +429,10 @@ Partial Public Class frm_chinh
         End If
 
         If (cc And 2048) Then
-            CType(XaTron, Control).Visible = True
+            XaTron.Visible = True
             XaTron.Chay = True
         Else
-            CType(XaTron, Control).Visible = False
+            XaTron.Visible = False
             XaTron.Chay = False
         End If
         If DangLamViec Then
@@ -713,9 +713,9 @@ Partial Public Class frm_chinh
                 ' failed insert never leaves parameters on it for the next command.
                 cmd.Parameters.Clear()
                 Try
-                    ThemThamSo(cmd, "@Ngay", CStr(LX.Ngay))
-                    ThemThamSo(cmd, "@Gio", CStr(LX.Gio))
-                    ThemThamSo(cmd, "@SoXe", CStr(LX.SoXe))
+                    ThemThamSo(cmd, "@Ngay", LX.Ngay)
+                    ThemThamSo(cmd, "@Gio", LX.Gio)
+                    ThemThamSo(cmd, "@SoXe", LX.SoXe)
                     ThemThamSo(cmd, "@MaLamViec", MaLamviec)
                     cmd.ExecuteNonQuery()
                 Finally
