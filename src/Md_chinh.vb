@@ -16,6 +16,7 @@ Module Md_chinh
     Public MC_Next As Mac
     Public InmeCDKT As Boolean = False
     Public MaCTKH As Integer
+    Public MaCTKH_Next As Integer
     Public MaLVin As String
     Public KhoiTao As Boolean
     Public Bi As BiCan

@@ -326,13 +326,6 @@ Public Class frm_Mac_ThamSo_Next
         MC_Next.CotLieu4 = DG_mac(dong, 7)
         MC_Next.CotLieu5 = DG_mac(dong, 8)
 
-        ' Luu Ten Mac va thuoc tinh TS, MC vao CSDL
-        SQLStr = "Update ThamSo Set TenMac=?"
-        cmd.CommandText = SQLStr
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@TenMac", Trim(TS_Next.TenMac))
-        cmd.ExecuteNonQuery()
-        cmd.Parameters.Clear()
         '********************************************** CACH LAM MOI ***********************************************
         TS_Next.SoPhieu = luusophieu
         TS_Next.KhoiLuongDaXuat = luusokhoi
@@ -358,6 +351,13 @@ Public Class frm_Mac_ThamSo_Next
             txt_tgtron.Select()
             Exit Sub
         End If
+        ' Luu Ten Mac va thuoc tinh TS, MC vao CSDL
+        SQLStr = "Update ThamSo Set TenMac=?"
+        cmd.CommandText = SQLStr
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@TenMac", Trim(TS_Next.TenMac))
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
         TS_Next.SoXe = Trim(CB_soxe.Text)
         TS_Next.KhoiLuongMe = Val(TB_sokhoi.Text)
         TS_Next.SoMeDinhMuc = CInt(Val(TB_some.Text))
@@ -374,15 +374,17 @@ Public Class frm_Mac_ThamSo_Next
         Dim so, d1 As Integer
 
         ' Rows are matched by customer and job-site name, not by code, and only the first match is
-        ' used. The ticket number continues from the stored one, for example 41 becomes 42.
-        ' Check_phieu resets the ticket number and delivered mass to 0.
+        ' used. The code goes to MaCTKH_Next, and becomes MaCTKH when this truck takes over. For
+        ' the running truck's own pair the ticket number is the stored one + 1, for example 41
+        ' becomes 42, as the running truck takes the stored one + 1; another pair continues from
+        ' its stored number. Check_phieu resets the ticket number and delivered mass to 0.
         For Each dr In tab_CTKH.Rows
             If TS_Next.KhachHang = dr("TenKhachHang") And TS_Next.CongTrinh = dr("TenCongTrinh") Then
                 ' Du lieu ton tai
-                MaCTKH = dr("Ma_CT_KH")
+                MaCTKH_Next = dr("Ma_CT_KH")
                 datontai = True
                 TS_Next.SoPhieu = dr("SoPhieu")
-                TS_Next.SoPhieu += 1
+                If MaCTKH_Next = MaCTKH Then TS_Next.SoPhieu += 1
                 TS_Next.KhoiLuongDaXuat = dr("KhoiLuongDaXuat")
                 If Check_phieu.Checked Then
                     TS_Next.SoPhieu = 0
@@ -392,7 +394,7 @@ Public Class frm_Mac_ThamSo_Next
                 "KhoiLuongDaXuat='" & TS_Next.KhoiLuongDaXuat & _
                 "',KhoiLuongDat='" & TS_Next.KhoiLuongDat & _
                 "',SoPhieu='" & TS_Next.SoPhieu & _
-                "' Where str(Ma_CT_KH)='" & Str(MaCTKH) & "'"
+                "' Where str(Ma_CT_KH)='" & Str(MaCTKH_Next) & "'"
                 cmd = New OleDbCommand(SQLStr, Cn)
                 cmd.ExecuteNonQuery()
                 Exit For
@@ -410,15 +412,15 @@ Public Class frm_Mac_ThamSo_Next
                 so = tab_CTKH.Rows(d1).Item("Ma_CT_KH")
                 so = so + 1
             End If
-            MaCTKH = so
+            MaCTKH_Next = so
             TS_Next.SoPhieu = 0
             TS_Next.KhoiLuongDaXuat = 0
-            SQLStr = "Insert into CongTrinh_KhachHang(Ma_CT_KH,MaCongTrinh,TenCongTrinh,MaKhachHang,TenKhachHang,KhoiLuongDaXuat,KhoiLuongDat,SoPhieu) values ('" & MaCTKH & "','" & TS_Next.MaCongTrinh & "',?,'" & TS_Next.MaKhachHang & "',?,'" & TS_Next.KhoiLuongDaXuat & "','" & TS_Next.KhoiLuongDat & "','" & TS_Next.SoPhieu & "')"
+            SQLStr = "Insert into CongTrinh_KhachHang(Ma_CT_KH,MaCongTrinh,TenCongTrinh,MaKhachHang,TenKhachHang,KhoiLuongDaXuat,KhoiLuongDat,SoPhieu) values ('" & MaCTKH_Next & "','" & TS_Next.MaCongTrinh & "',?,'" & TS_Next.MaKhachHang & "',?,'" & TS_Next.KhoiLuongDaXuat & "','" & TS_Next.KhoiLuongDat & "','" & TS_Next.SoPhieu & "')"
             cmd = New OleDbCommand(SQLStr, Cn)
             cmd.Parameters.AddWithValue("@TenCongTrinh", Trim(TS_Next.CongTrinh))
             cmd.Parameters.AddWithValue("@TenKhachHang", Trim(TS_Next.KhachHang))
             cmd.ExecuteNonQuery()
-            tab_CTKH.Rows.Add(MaCTKH, TS_Next.MaCongTrinh, Trim(TS_Next.CongTrinh), TS_Next.MaKhachHang, Trim(TS_Next.KhachHang), TS_Next.KhoiLuongDaXuat, TS_Next.KhoiLuongDat, TS_Next.SoPhieu)
+            tab_CTKH.Rows.Add(MaCTKH_Next, TS_Next.MaCongTrinh, Trim(TS_Next.CongTrinh), TS_Next.MaKhachHang, Trim(TS_Next.KhachHang), TS_Next.KhoiLuongDaXuat, TS_Next.KhoiLuongDat, TS_Next.SoPhieu)
         End If
         SQLStr = "Update ThamSo Set " & _
                "KhoiLuongMe='" & TS_Next.KhoiLuongMe & _
@@ -426,7 +428,7 @@ Public Class frm_Mac_ThamSo_Next
                "',ThoiGianXa='" & TS_Next.ThoiGianXa & _
                "',ThoiGianTron='" & TS_Next.ThoiGianTron & _
                "',SoXe=?" & _
-               ",Ma_CT_KH='" & MaCTKH & "'"
+               ",Ma_CT_KH='" & MaCTKH_Next & "'"
         cmd = New OleDbCommand(SQLStr, Cn)
         cmd.Parameters.AddWithValue("@SoXe", TS_Next.SoXe)
         cmd.ExecuteNonQuery()

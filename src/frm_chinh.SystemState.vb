@@ -224,15 +224,16 @@ Partial Public Class frm_chinh
                 ' run.
                 CheDoKiemTra = D_chedo.TrangThaiDen
                 Md_chinh.TS_Next.InTungMe = Md_chinh.TS.InTungMe
-                ' The delivered total carries over to the next truck only when its ticket count is
-                ' already above zero.
-                If Md_chinh.TS_Next.SoPhieu > 0 Then
+                ' The delivered total carries over to the next truck only when it goes to the
+                ' running truck's own pair and its ticket count is already above zero.
+                If Md_chinh.TS_Next.SoPhieu > 0 And Md_chinh.MaCTKH_Next = Md_chinh.MaCTKH Then
                     Md_chinh.TS_Next.KhoiLuongDaXuat = Md_chinh.TS.KhoiLuongDaXuat
                 End If
                 ' The next truck's settings replace the current ones before KhoiTaoThamSo runs, so
                 ' it starts from the new values.
                 Md_chinh.TS = Md_chinh.TS_Next
                 Md_chinh.MC = Md_chinh.MC_Next
+                Md_chinh.MaCTKH = Md_chinh.MaCTKH_Next
                 KhoiTaoThamSo()
                 Md_chinh.KhoiTao = True
                 Md_chinh.XeNext = False

@@ -4,7 +4,7 @@ Public Class PlcTests
     ''' A plant ready to start a truck: the chosen customer and project have 4 tickets and 5000 kg
     ''' delivered, and the PLC reports the mixer ready and no weighing fault.
     ''' </summary>
-    Private Shared Sub SanSang(ByVal plant As NhaMayThu)
+    Friend Shared Sub SanSang(ByVal plant As NhaMayThu)
         NhaMayThu.Sql("update ThamSo set Ma_CT_KH = 3")
         NhaMayThu.Sql("insert into CongTrinh_KhachHang values (3, 1, 'Quốc lộ 1', 1, 'Công ty A', 5000, 50000, 4)")
         plant.DatTu("HR0007 0020")
